@@ -30,8 +30,8 @@ Public Class Form1
         Dim rs As System.Resources.ResXResourceSet = Nothing
 
         ' Both this path and the one opened below are relative to the current working directory.
-        ' Their different casing still matches because Windows file names ignore case.
-        If System.IO.File.Exists("resources.resx") = True Then
+        ' They are spelled the same because file names may be case-sensitive.
+        If System.IO.File.Exists("Resources.resx") = True Then
 
             rs = New System.Resources.ResXResourceSet("Resources.resx")
 
