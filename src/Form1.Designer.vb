@@ -358,7 +358,7 @@ Partial Class Form1
         Me.lblTotalWordCount.Font = New System.Drawing.Font("Arial", 11.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblTotalWordCount.Location = New System.Drawing.Point(131, 96)
         Me.lblTotalWordCount.Name = "lblTotalWordCount"
-        Me.lblTotalWordCount.Size = New System.Drawing.Size(119, 17)
+        Me.lblTotalWordCount.Size = New System.Drawing.Size(119, 19)
         Me.lblTotalWordCount.TabIndex = 37
         Me.lblTotalWordCount.Text = "0"
         Me.lblTotalWordCount.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -386,7 +386,7 @@ Partial Class Form1
         Me.lblKeywordOccurrence.Font = New System.Drawing.Font("Arial", 11.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblKeywordOccurrence.Location = New System.Drawing.Point(131, 63)
         Me.lblKeywordOccurrence.Name = "lblKeywordOccurrence"
-        Me.lblKeywordOccurrence.Size = New System.Drawing.Size(119, 17)
+        Me.lblKeywordOccurrence.Size = New System.Drawing.Size(119, 19)
         Me.lblKeywordOccurrence.TabIndex = 35
         Me.lblKeywordOccurrence.Text = "0"
         Me.lblKeywordOccurrence.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -396,7 +396,7 @@ Partial Class Form1
         Me.lblKeywordDensity.Font = New System.Drawing.Font("Arial", 11.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblKeywordDensity.Location = New System.Drawing.Point(131, 30)
         Me.lblKeywordDensity.Name = "lblKeywordDensity"
-        Me.lblKeywordDensity.Size = New System.Drawing.Size(119, 17)
+        Me.lblKeywordDensity.Size = New System.Drawing.Size(119, 19)
         Me.lblKeywordDensity.TabIndex = 33
         Me.lblKeywordDensity.Text = "0%"
         Me.lblKeywordDensity.TextAlign = System.Drawing.ContentAlignment.MiddleRight

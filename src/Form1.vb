@@ -172,9 +172,15 @@ Public Class Form1
 
     Private Sub SaveSettings()
 
+        SaveSetting("Blog Equalizer", "Density Analyzer", "txtKeyword", txtKeyword.Text)
+        SaveSetting("Blog Equalizer", "Density Analyzer", "txtText", txtText.Text)
+
     End Sub
 
     Private Sub RestoreSettings()
+
+        txtKeyword.Text = GetSetting("Blog Equalizer", "Density Analyzer", "txtKeyword", "")
+        txtText.Text = GetSetting("Blog Equalizer", "Density Analyzer", "txtText", "")
 
     End Sub
 
@@ -285,10 +291,11 @@ Public Class Form1
         SaveSettings()
 
         Try
-            ' Line breaks become spaces so that words on different lines are split apart. Only
+            ' Line feeds become spaces so that words on different lines are split apart, whether
+            ' a line ends in vbLf or vbNewLine (the vbCr left then is trimmed off its word). Only
             ' spaces and line breaks separate words; a tab between two words leaves them counted
             ' as one.
-            Dim strText As String = Replace(txtText.Text.Trim(), vbNewLine, " ").Trim
+            Dim strText As String = Replace(txtText.Text.Trim(), vbLf, " ").Trim
             Dim intOccurences As Integer = GetStringOccurences(strText, txtKeyword.Text.Trim)
             Dim intNumWords As Integer = 0
 
