@@ -219,9 +219,7 @@ Public Class Form1Tests
     <Fact>
     Public Sub ExitEndsTheProgram()
 
-        Dim strFolder As String = NewFolder()
-        IO.File.Copy(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Resources.resx"), IO.Path.Combine(strFolder, "Resources.resx"))
-        Using p As Diagnostics.Process = StartProgram(strFolder)
+        Using p As Diagnostics.Process = StartProgram(AppDomain.CurrentDomain.BaseDirectory)
             Dim strWindow As String = WindowOf("^Blog Equalizer$")
             ' File is the first menu, and Exit its only item.
             Xdotool("mousemove --window " & strWindow & " 30 12 click 1")
