@@ -97,7 +97,8 @@ Public Class Form1
 
             Me.pnlMain.Top = 30
             Me.pnlMain.Left = 0
-            Me.Width = pnlMain.Width
+            ' Adding the border width makes the client area as wide as the panel.
+            Me.Width = pnlMain.Width + (Me.Width - Me.ClientSize.Width)
             ' 510 + 68 = 578 leaves room for the menu strip and the title bar.
             Me.Height = pnlMain.Height + 68
 
@@ -499,7 +500,8 @@ Public Class Form1
         Dim intWord3Count As Integer
 
         ' An empty list counts as 1 so the product reflects only the filled lists; for example 3,
-        ' 0 and 2 words give 6. When all three lists are empty the total is 0.
+        ' 2 and 0 words give 6. As in Generate, the lists count only when filled in order, so the
+        ' total is 0 when list 1 is empty or list 3 is filled while list 2 is empty.
         If arrWords1.Count > 0 Then
             intWord1Count = arrWords1.Count
         Else
@@ -520,7 +522,7 @@ Public Class Form1
 
         Dim intTotalCombinations As Integer
 
-        If arrWords1.Count = 0 And arrWords2.Count = 0 And arrWords3.Count = 0 Then
+        If arrWords1.Count = 0 Or (arrWords2.Count = 0 And arrWords3.Count > 0) Then
             intTotalCombinations = 0
         Else
             intTotalCombinations = intWord1Count * intWord2Count * intWord3Count

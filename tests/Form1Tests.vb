@@ -197,7 +197,7 @@ Public Class Form1Tests
             Assert.Equal("Layout test", f.Text)
             Assert.False(f.picLeftAd.Visible Or f.picRightAd.Visible Or f.picBottomAd.Visible)
             Assert.Equal(New Drawing.Point(0, 30), f.pnlMain.Location)
-            Assert.Equal(f.pnlMain.Width, f.Width)
+            Assert.Equal(f.pnlMain.Width, f.ClientSize.Width)
             Assert.Equal(f.pnlMain.Height + 68, f.Height)
         End Using
 
