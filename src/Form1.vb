@@ -324,8 +324,8 @@ Public Class Form1
         FillWordArrays()
 
         Dim strWord1 As String
-        Dim arrWord2 As String
-        Dim arrWord3 As String
+        Dim strWord2 As String
+        Dim strWord3 As String
         Dim strConcatenatedWords As String
         Dim strCombinationsString As String
 
@@ -340,22 +340,22 @@ Public Class Form1
 
                 For j = 0 To arrWords2.Count - 1
 
-                    arrWord2 = arrWords2.Item(j)
+                    strWord2 = arrWords2.Item(j)
 
                     For k = 0 To arrWords3.Count - 1
 
-                        arrWord3 = arrWords3.Item(k)
+                        strWord3 = arrWords3.Item(k)
 
                         If Me.radSeperatorNothing.Checked = True Then
-                            strConcatenatedWords = strWord1 & arrWord2 & arrWord3
+                            strConcatenatedWords = strWord1 & strWord2 & strWord3
                         ElseIf Me.radSeperatorSpace.Checked = True Then
-                            strConcatenatedWords = strWord1 & " " & arrWord2 & " " & arrWord3
+                            strConcatenatedWords = strWord1 & " " & strWord2 & " " & strWord3
                         ElseIf Me.radSeperatorPlus.Checked = True Then
-                            strConcatenatedWords = strWord1 & "+" & arrWord2 & "+" & arrWord3
+                            strConcatenatedWords = strWord1 & "+" & strWord2 & "+" & strWord3
                         ElseIf Me.radSeperatorMinus.Checked = True Then
-                            strConcatenatedWords = strWord1 & "-" & arrWord2 & "-" & arrWord3
+                            strConcatenatedWords = strWord1 & "-" & strWord2 & "-" & strWord3
                         ElseIf Me.radSeperatorCustom.Checked = True Then
-                            strConcatenatedWords = strWord1 & txtCustom.Text & arrWord2 & txtCustom.Text & arrWord3
+                            strConcatenatedWords = strWord1 & txtCustom.Text & strWord2 & txtCustom.Text & strWord3
                         End If
 
                         If Me.radWrapInBrackets.Checked = True Then
@@ -380,18 +380,18 @@ Public Class Form1
 
                 For j = 0 To arrWords2.Count - 1
 
-                    arrWord2 = arrWords2.Item(j)
+                    strWord2 = arrWords2.Item(j)
 
                     If Me.radSeperatorNothing.Checked = True Then
-                        strConcatenatedWords = strWord1 & arrWord2
+                        strConcatenatedWords = strWord1 & strWord2
                     ElseIf Me.radSeperatorSpace.Checked = True Then
-                        strConcatenatedWords = strWord1 & " " & arrWord2
+                        strConcatenatedWords = strWord1 & " " & strWord2
                     ElseIf Me.radSeperatorPlus.Checked = True Then
-                        strConcatenatedWords = strWord1 & "+" & arrWord2
+                        strConcatenatedWords = strWord1 & "+" & strWord2
                     ElseIf Me.radSeperatorMinus.Checked = True Then
-                        strConcatenatedWords = strWord1 & "-" & arrWord2
+                        strConcatenatedWords = strWord1 & "-" & strWord2
                     ElseIf Me.radSeperatorCustom.Checked = True Then
-                        strConcatenatedWords = strWord1 & txtCustom.Text & arrWord2
+                        strConcatenatedWords = strWord1 & txtCustom.Text & strWord2
                     End If
 
                     If Me.radWrapInBrackets.Checked = True Then
