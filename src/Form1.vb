@@ -185,7 +185,7 @@ Public Class Form1
 
     End Sub
 
-    Private Sub btnCalculate_Click(sender As Object, e As EventArgs) Handles btnCalculate_BlogAssistant.Click
+    Private Sub btnCalculate_BlogAssistant_Click(sender As Object, e As EventArgs) Handles btnCalculate_BlogAssistant.Click
 
         Dim frm As New frmDisplayPreview
         ' Replace removes the colon from each label, so "Title:" becomes the heading "Title".
