@@ -61,7 +61,7 @@ Partial Class Form1
         Me.Label4 = New System.Windows.Forms.Label()
         Me.btnCalculate_DensityAnalyzer = New System.Windows.Forms.Button()
         Me.txtKeyword = New System.Windows.Forms.TextBox()
-        Me.lblMainFolder = New System.Windows.Forms.Label()
+        Me.lblKeyword = New System.Windows.Forms.Label()
         Me.TabPage3 = New System.Windows.Forms.TabPage()
         Me.txtCustom = New System.Windows.Forms.TextBox()
         Me.Panel1 = New System.Windows.Forms.Panel()
@@ -322,7 +322,7 @@ Partial Class Form1
         Me.TabPage2.Controls.Add(Me.Label4)
         Me.TabPage2.Controls.Add(Me.btnCalculate_DensityAnalyzer)
         Me.TabPage2.Controls.Add(Me.txtKeyword)
-        Me.TabPage2.Controls.Add(Me.lblMainFolder)
+        Me.TabPage2.Controls.Add(Me.lblKeyword)
         Me.TabPage2.Location = New System.Drawing.Point(4, 26)
         Me.TabPage2.Name = "TabPage2"
         Me.TabPage2.Padding = New System.Windows.Forms.Padding(3)
@@ -439,14 +439,14 @@ Partial Class Form1
         Me.txtKeyword.Size = New System.Drawing.Size(326, 25)
         Me.txtKeyword.TabIndex = 0
         '
-        'lblMainFolder
+        'lblKeyword
         '
-        Me.lblMainFolder.AutoSize = True
-        Me.lblMainFolder.Location = New System.Drawing.Point(42, 15)
-        Me.lblMainFolder.Name = "lblMainFolder"
-        Me.lblMainFolder.Size = New System.Drawing.Size(108, 17)
-        Me.lblMainFolder.TabIndex = 35
-        Me.lblMainFolder.Text = "Enter Keyword:"
+        Me.lblKeyword.AutoSize = True
+        Me.lblKeyword.Location = New System.Drawing.Point(42, 15)
+        Me.lblKeyword.Name = "lblKeyword"
+        Me.lblKeyword.Size = New System.Drawing.Size(108, 17)
+        Me.lblKeyword.TabIndex = 35
+        Me.lblKeyword.Text = "Enter Keyword:"
         '
         'TabPage3
         '
@@ -793,7 +793,7 @@ Partial Class Form1
     Friend WithEvents Label4 As Label
     Friend WithEvents btnCalculate_DensityAnalyzer As Button
     Friend WithEvents txtKeyword As TextBox
-    Friend WithEvents lblMainFolder As Label
+    Friend WithEvents lblKeyword As Label
     Friend WithEvents txtCustom As TextBox
     Friend WithEvents Panel1 As Panel
     Friend WithEvents radWrapInQuotes As RadioButton
